@@ -141,10 +141,6 @@ Partial Public Class frmEntrenar
     End Sub
 
     Private Sub cmdSiguiente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSiguiente.Click
-        ' A non-numeric entry in txtDia or txtMes makes the comparison raise a conversion error,
-        ' which this suppresses instead of ending the handler.
-        On Error Resume Next
-
         If optEscribir.Checked = True Then
             ' The whole phrase must be typed, including "el" and "de", exactly as writedate builds
             ' it.
@@ -155,9 +151,10 @@ Partial Public Class frmEntrenar
             maximum = maximum + 1
         End If
         If optLeer.Checked = True Then
-            ' The text is converted to a number before comparing, so "07" matches 7.
-            If dia = txtDia.Text Then
-                If mes = txtMes.Text Then
+            ' The text is converted to a number before comparing, so "07" matches 7; an empty or
+            ' non-numeric day or month counts as a wrong answer.
+            If IsNumeric(txtDia.Text) AndAlso dia = txtDia.Text Then
+                If IsNumeric(txtMes.Text) AndAlso mes = txtMes.Text Then
                     resultaat = resultaat + 1
                 End If
             End If

@@ -70,12 +70,15 @@ Public Class frmEntrenarTests
             Assert.False(f.Controls("lblCifras").Visible)
 
             Dim fecha() As Integer = cifras(f)
-            f.Controls("txtDia").Text = fecha(0).ToString()
+            f.Controls("txtDia").Text = "0" & fecha(0)
             Assert.Equal("1/1", responder(f, "txtMes", fecha(1).ToString()))
+
+            f.Controls("txtDia").Text = ""
+            Assert.Equal("1/2", responder(f, "txtMes", ""))
 
             fecha = cifras(f)
             f.Controls("txtDia").Text = fecha(0).ToString()
-            Assert.Equal("1/2", responder(f, "txtMes", (fecha(1) Mod 12 + 1).ToString()))
+            Assert.Equal("1/3", responder(f, "txtMes", (fecha(1) Mod 12 + 1).ToString()))
         End Using
     End Sub
 
